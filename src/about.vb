@@ -1,0 +1,3 @@
+Public Class about
+
+End Class
