@@ -24,14 +24,16 @@ Friend Module DemoTweakDriver
                 End Try
             End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("A dialog was left open.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ' Runs click while a timer answers what it opens: the file dialog gets path and "Open", any
-    ' other dialog is closed after its caption, message and control texts are noted. Mono's message
-    ' box paints its message from the field msgbox_text rather than showing it in a control.
+    ' Runs click while a timer answers what it opens: the file dialog gets the folder of path and
+    ' "Open" (Mono's dialog refuses any name while it stands in a folder that is gone), then path
+    ' and "Open"; any other dialog is closed after its caption, message and control texts are
+    ' noted. Mono's message box paints its message from the field msgbox_text, not in a control.
     Friend Function Answer(click As Action, Optional path As String = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Using timer As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -41,8 +43,11 @@ Friend Module DemoTweakDriver
                         If TypeOf dialog Is DemoTweak Then Continue For
                         Dim open As Button = Descendants(Of Button)(dialog).FirstOrDefault(Function(b) b.Text = "Open")
                         If open IsNot Nothing Then
-                            Descendants(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                            open.PerformClick()
+                            Dim name As ComboBox = Descendants(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                            For Each typed In {IO.Path.GetDirectoryName(path), path}
+                                name.Text = typed
+                                open.PerformClick()
+                            Next
                         Else
                             Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                             seen.Add(String.Join(vbLf, {dialog.Text, CStr(message?.GetValue(dialog))}.Concat(Descendants(Of Control)(dialog).Select(Function(c) c.Text))))
