@@ -166,7 +166,7 @@ Partial Class DemoTweak
         '
         Me.OpenSETTINGSexeToolStripMenuItem.Image = CType(resources.GetObject("OpenSETTINGSexeToolStripMenuItem.Image"), System.Drawing.Image)
         Me.OpenSETTINGSexeToolStripMenuItem.Name = "OpenSETTINGSexeToolStripMenuItem"
-        Me.OpenSETTINGSexeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.O), System.Windows.Forms.Keys)
+        Me.OpenSETTINGSexeToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.OpenSETTINGSexeToolStripMenuItem.Size = New System.Drawing.Size(216, 22)
         Me.OpenSETTINGSexeToolStripMenuItem.Text = "open ( Settings )"
         Me.OpenSETTINGSexeToolStripMenuItem.Visible = False
@@ -175,7 +175,7 @@ Partial Class DemoTweak
         '
         Me.SaveSETTINGSexeToolStripMenuItem.Image = CType(resources.GetObject("SaveSETTINGSexeToolStripMenuItem.Image"), System.Drawing.Image)
         Me.SaveSETTINGSexeToolStripMenuItem.Name = "SaveSETTINGSexeToolStripMenuItem"
-        Me.SaveSETTINGSexeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SaveSETTINGSexeToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.SaveSETTINGSexeToolStripMenuItem.Size = New System.Drawing.Size(216, 22)
         Me.SaveSETTINGSexeToolStripMenuItem.Text = "save ( Settings )"
         Me.SaveSETTINGSexeToolStripMenuItem.Visible = False

@@ -61,6 +61,12 @@ Friend Module DemoTweakDriver
         Return seen
     End Function
 
+    ' Presses a shortcut the way the form gets it from the keyboard.
+    Friend Sub Press(form As DemoTweak, keys As Keys)
+        Dim message As Message = Message.Create(form.Handle, &H100, CType(keys And Keys.KeyCode, IntPtr), IntPtr.Zero)
+        GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {message, keys})
+    End Sub
+
     Private Function Descendants(Of T As Control)(parent As Control) As IEnumerable(Of T)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(Of Control)(c))).OfType(Of T)()
     End Function

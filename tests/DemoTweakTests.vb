@@ -132,6 +132,27 @@ Public Class DemoTweakTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ShortcutsReachTheGameItemsAndNotTheHiddenSettingsItems()
+        WithForm(
+            Sub(form, folder)
+                Dim game As String = MakeFile(folder, "pes2012.exe", 17417891, GameBytes)
+                Answer(Sub() Press(form, Keys.Control Or Keys.O), game)
+                Assert.Equal("pes2012demo EXE loaded ...", form.lblLoadGame.Text)
+
+                Dim settings As String = MakeFile(folder, "settings.exe", 674446, New Dictionary(Of Integer, Byte))
+                Answer(Sub() Press(form, Keys.Control Or Keys.O), settings)
+                Assert.False(form.GroupBoxSettings.Enabled)
+                Assert.Contains("Settings saved...", Assert.Single(Answer(Sub() Press(form, Keys.Control Or Keys.S))))
+            End Sub)
+        WithForm(
+            Sub(form, folder)
+                OpenSettings(form, folder, 1280, 1024)
+
+                Assert.Empty(Answer(Sub() Press(form, Keys.Control Or Keys.S)))
+            End Sub)
+    End Sub
+
     ' Settings file
 
     <Fact>
