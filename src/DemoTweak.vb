@@ -663,18 +663,19 @@ Public Class DemoTweak
 
         ' FileMode.Open needs the file to exist. Writing at a fixed Position replaces bytes in
         ' place, and the file length stays the same while the offsets lie inside it.
+        ' The text must convert to a Short (-32768 to 32767) or CType throws, here before the
+        ' file is opened, so nothing is written.
+        Dim wert10 As Short = CType(TextBoxResolution1.Text, Short)
+        Dim wert11 As Short = CType(TextBoxResolution2.Text, Short)
         Dim ExeFile As New IO.BinaryWriter(File.Open(TextBoxPfadSettings.Text, FileMode.Open))
 
         ' Width and height go in as 16-bit little-endian values at three pairs of offsets, with
         ' height 4 bytes after width in each pair. Only the first pair (674240/674244) is read
-        ' when the file is opened. The text must convert to a Short (-32768 to 32767) or CType
-        ' throws, and writes made before it stay in the file.
+        ' when the file is opened.
         ExeFile.BaseStream.Position = 674240 'Position angeben an der das Byte liegt
-        Dim wert10 As Short = CType(TextBoxResolution1.Text, Short)
         ExeFile.Write(wert10)
 
         ExeFile.BaseStream.Position = 674244 'Position angeben an der das Byte liegt
-        Dim wert11 As Short = CType(TextBoxResolution2.Text, Short)
         ExeFile.Write(wert11)
         '-------------------------------------------------------------------------------------------------
         ExeFile.BaseStream.Position = 674304 'Position angeben an der das Byte liegt

@@ -236,6 +236,23 @@ Public Class DemoTweakTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SaveSettingsWithASizeThatIsNotANumberWritesNothingAndLetsTheFileGo()
+        WithForm(
+            Sub(form, folder)
+                Dim settings As String = OpenSettings(form, folder, 1280, 1024)
+                Dim expected As Byte() = File.ReadAllBytes(settings)
+                form.CheckBoxResolutionManual.Checked = True
+                form.TextBoxResolution1.Text = "1600"
+                form.TextBoxResolution2.Text = "9OO"
+
+                Assert.Throws(Of InvalidCastException)(Sub() Answer(AddressOf form.SaveSETTINGSexeToolStripMenuItem.PerformClick))
+
+                File.Open(settings, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+                Assert.Equal(expected, File.ReadAllBytes(settings))
+            End Sub)
+    End Sub
+
     ' Dialogs and close
 
     <Fact>
