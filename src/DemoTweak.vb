@@ -661,12 +661,13 @@ Public Class DemoTweak
 
     Private Sub SaveSETTINGSexeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveSETTINGSexeToolStripMenuItem.Click
 
-        ' FileMode.Open needs the file to exist. Writing at a fixed Position replaces bytes in
-        ' place, and the file length stays the same while the offsets lie inside it.
         ' The text must convert to a Short (-32768 to 32767) or CType throws, here before the
         ' file is opened, so nothing is written.
         Dim wert10 As Short = CType(TextBoxResolution1.Text, Short)
         Dim wert11 As Short = CType(TextBoxResolution2.Text, Short)
+
+        ' FileMode.Open needs the file to exist. Writing at a fixed Position replaces bytes in
+        ' place, and the file length stays the same while the offsets lie inside it.
         Dim ExeFile As New IO.BinaryWriter(File.Open(TextBoxPfadSettings.Text, FileMode.Open))
 
         ' Width and height go in as 16-bit little-endian values at three pairs of offsets, with
