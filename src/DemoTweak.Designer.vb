@@ -228,7 +228,7 @@ Partial Class DemoTweak
         Me.PesonlinedeToolStripMenuItem.Image = CType(resources.GetObject("PesonlinedeToolStripMenuItem.Image"), System.Drawing.Image)
         Me.PesonlinedeToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.PesonlinedeToolStripMenuItem.Name = "PesonlinedeToolStripMenuItem"
-        Me.PesonlinedeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.LButton Or System.Windows.Forms.Keys.ShiftKey Or System.Windows.Forms.Keys.Space), System.Windows.Forms.Keys)
+        Me.PesonlinedeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D1), System.Windows.Forms.Keys)
         Me.PesonlinedeToolStripMenuItem.Size = New System.Drawing.Size(215, 22)
         Me.PesonlinedeToolStripMenuItem.Text = "pes.online.de"
         '
@@ -241,7 +241,7 @@ Partial Class DemoTweak
         '
         Me.PescornernetToolStripMenuItem.Image = CType(resources.GetObject("PescornernetToolStripMenuItem.Image"), System.Drawing.Image)
         Me.PescornernetToolStripMenuItem.Name = "PescornernetToolStripMenuItem"
-        Me.PescornernetToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.RButton Or System.Windows.Forms.Keys.ShiftKey Or System.Windows.Forms.Keys.Space), System.Windows.Forms.Keys)
+        Me.PescornernetToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D2), System.Windows.Forms.Keys)
         Me.PescornernetToolStripMenuItem.Size = New System.Drawing.Size(215, 22)
         Me.PescornernetToolStripMenuItem.Text = "pescorner.net"
         '
@@ -254,7 +254,7 @@ Partial Class DemoTweak
         '
         Me.ModdingwaycomToolStripMenuItem.Image = CType(resources.GetObject("ModdingwaycomToolStripMenuItem.Image"), System.Drawing.Image)
         Me.ModdingwaycomToolStripMenuItem.Name = "ModdingwaycomToolStripMenuItem"
-        Me.ModdingwaycomToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.LButton Or System.Windows.Forms.Keys.RButton Or System.Windows.Forms.Keys.ShiftKey Or System.Windows.Forms.Keys.Space), System.Windows.Forms.Keys)
+        Me.ModdingwaycomToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D3), System.Windows.Forms.Keys)
         Me.ModdingwaycomToolStripMenuItem.Size = New System.Drawing.Size(215, 22)
         Me.ModdingwaycomToolStripMenuItem.Text = "moddingway.com"
         '
