@@ -68,11 +68,11 @@ Public Class DemoTweak
 
 
     'Resolution von demo
-    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarResolution.Scroll
+    Private Sub TrackBarResolution_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarResolution.Scroll
 
         ' Positions 0 to 8 match TrackBarResolution.Maximum = 8. The same index-to-size table
-        ' appears in TrackBar1_ValueChanged and TextBoxSummeResolution_TextChanged and must stay
-        ' in step.
+        ' appears in TrackBarResolution_ValueChanged and TextBoxSummeResolution_TextChanged and
+        ' must stay in step.
         If TrackBarResolution.Value = 0 Then
             lblResolution.Text = "800 x 600"
         End If
@@ -111,7 +111,7 @@ Public Class DemoTweak
 
     End Sub
 
-    Private Sub TrackBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarResolution.ValueChanged
+    Private Sub TrackBarResolution_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarResolution.ValueChanged
 
 
         ' This is also raised when TextBoxSummeResolution_TextChanged sets Value. Moving the
@@ -229,8 +229,8 @@ Public Class DemoTweak
 
 
         ' A size not listed here leaves the trackbar where it was, and the width and height boxes
-        ' keep the values read from the file. Setting Value raises TrackBar1_ValueChanged, which
-        ' writes the same numbers back into the boxes.
+        ' keep the values read from the file. Setting Value raises TrackBarResolution_ValueChanged,
+        ' which writes the same numbers back into the boxes.
         If TextBoxSummeResolution.Text = "800600" Then
 
             TrackBarResolution.Value = 0
