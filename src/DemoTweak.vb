@@ -323,47 +323,47 @@ Public Class DemoTweak
             ' One byte holds the match time in minutes. ComboBoxTime shows it only when the value
             ' is one of the twelve listed in TextBoxTime1_TextChanged.
             br.BaseStream.Position = 9905194 'Position angeben an der das Byte liegt
-            TextBoxTime1.Text = CType(br.ReadByte(), String)
+            TextBoxTime1.Text = br.ReadByte()
 
             'Kamera Liste
             br.BaseStream.Position = 17417714 'Position angeben an der das Byte liegt
             ' These offsets must match the ones in SaveDEMOexeToolStripMenuItem_Click one for one.
             ' Each value is a single byte, so it reads as 0 to 255, the same range as the
             ' NumericUpDown maximum of 255.
-            TextBoxNormalLongHeight.Text = CType(br.ReadByte(), String)
+            TextBoxNormalLongHeight.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417722 'Position angeben an der das Byte liegt
-            TextBoxNormalLongNear.Text = CType(br.ReadByte(), String)
+            TextBoxNormalLongNear.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417727 'Position angeben an der das Byte liegt
-            TextBoxNormalLongFar.Text = CType(br.ReadByte(), String)
+            TextBoxNormalLongFar.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417790 'Position angeben an der das Byte liegt
-            TextBoxNormalMediumHeight.Text = CType(br.ReadByte(), String)
+            TextBoxNormalMediumHeight.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417798 'Position angeben an der das Byte liegt
-            TextBoxNormalMediumNear.Text = CType(br.ReadByte(), String)
+            TextBoxNormalMediumNear.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417803 'Position angeben an der das Byte liegt
-            TextBoxNormalMediumFar.Text = CType(br.ReadByte(), String)
+            TextBoxNormalMediumFar.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417866 'Position angeben an der das Byte liegt
-            TextBoxNormalCloseHeight.Text = CType(br.ReadByte(), String)
+            TextBoxNormalCloseHeight.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417874 'Position angeben an der das Byte liegt
-            TextBoxNormalCloseNear.Text = CType(br.ReadByte(), String)
+            TextBoxNormalCloseNear.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417879 'Position angeben an der das Byte liegt
-            TextBoxNormalCloseFar.Text = CType(br.ReadByte(), String)
+            TextBoxNormalCloseFar.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417890 'Position angeben an der das Byte liegt
-            TextBoxAngleClose.Text = CType(br.ReadByte(), String)
+            TextBoxAngleClose.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417814 'Position angeben an der das Byte liegt
-            TextBoxAngleMedium.Text = CType(br.ReadByte(), String)
+            TextBoxAngleMedium.Text = br.ReadByte()
 
             br.BaseStream.Position = 17417738 'Position angeben an der das Byte liegt
-            TextBoxAngleLong.Text = CType(br.ReadByte(), String)
+            TextBoxAngleLong.Text = br.ReadByte()
 
             br.Close()
 
