@@ -187,8 +187,7 @@ Public Class DemoTweak
 
         If dlgOeffnen.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Dim strPath As String = dlgOeffnen.FileName
-            TextBoxPfadSettings.Text = strPath
+            TextBoxPfadSettings.Text = dlgOeffnen.FileName
 
             '----------------------------------------------------------------------------------------------
             'Nur zum Checken
@@ -313,8 +312,7 @@ Public Class DemoTweak
 
         If dlgOeffnen.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Dim strPath As String = dlgOeffnen.FileName
-            TextBoxPfad.Text = strPath
+            TextBoxPfad.Text = dlgOeffnen.FileName
 
             '----------------------------------------------------------------------------------------------
             'Nur zum Checken
