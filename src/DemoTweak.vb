@@ -594,42 +594,33 @@ Public Class DemoTweak
         ' CType from String to Byte throws unless the text is a number within 0 to 255. The throw
         ' comes before that Write, so the offsets patched above it are already changed in the
         ' file.
-        Dim wert1 As Byte = CType(TextBoxNormalLongHeight.Text, Byte)
-        ExeFile2.Write(wert1)
+        ExeFile2.Write(CType(TextBoxNormalLongHeight.Text, Byte))
 
         ExeFile2.BaseStream.Position = 17417722 'Position angeben an der das Byte liegt
-        Dim wert2 As Byte = CType(TextBoxNormalLongNear.Text, Byte)
-        ExeFile2.Write(wert2)
+        ExeFile2.Write(CType(TextBoxNormalLongNear.Text, Byte))
 
         ExeFile2.BaseStream.Position = 17417727 'Position angeben an der das Byte liegt
-        Dim wert3 As Byte = CType(TextBoxNormalLongFar.Text, Byte)
-        ExeFile2.Write(wert3)
+        ExeFile2.Write(CType(TextBoxNormalLongFar.Text, Byte))
 
 
         ExeFile2.BaseStream.Position = 17417790 'Position angeben an der das Byte liegt
-        Dim wert4 As Byte = CType(TextBoxNormalMediumHeight.Text, Byte)
-        ExeFile2.Write(wert4)
+        ExeFile2.Write(CType(TextBoxNormalMediumHeight.Text, Byte))
 
         ExeFile2.BaseStream.Position = 17417798 'Position angeben an der das Byte liegt
-        Dim wert5 As Byte = CType(TextBoxNormalMediumNear.Text, Byte)
-        ExeFile2.Write(wert5)
+        ExeFile2.Write(CType(TextBoxNormalMediumNear.Text, Byte))
 
         ExeFile2.BaseStream.Position = 17417803 'Position angeben an der das Byte liegt
-        Dim wert6 As Byte = CType(TextBoxNormalMediumFar.Text, Byte)
-        ExeFile2.Write(wert6)
+        ExeFile2.Write(CType(TextBoxNormalMediumFar.Text, Byte))
 
 
         ExeFile2.BaseStream.Position = 17417866 'Position angeben an der das Byte liegt
-        Dim wert7 As Byte = CType(TextBoxNormalCloseHeight.Text, Byte)
-        ExeFile2.Write(wert7)
+        ExeFile2.Write(CType(TextBoxNormalCloseHeight.Text, Byte))
 
         ExeFile2.BaseStream.Position = 17417874 'Position angeben an der das Byte liegt
-        Dim wert8 As Byte = CType(TextBoxNormalCloseNear.Text, Byte)
-        ExeFile2.Write(wert8)
+        ExeFile2.Write(CType(TextBoxNormalCloseNear.Text, Byte))
 
         ExeFile2.BaseStream.Position = 17417879 'Position angeben an der das Byte liegt
-        Dim wert9 As Byte = CType(TextBoxNormalCloseFar.Text, Byte)
-        ExeFile2.Write(wert9)
+        ExeFile2.Write(CType(TextBoxNormalCloseFar.Text, Byte))
         '-------------------------------------------------------------------------------------------------
         'Kamera Angle 
 
@@ -637,16 +628,13 @@ Public Class DemoTweak
             ' Angles are written only when set Angle is ticked. Otherwise accepted angle edits
             ' stay in the angle boxes, and the file keeps its angle bytes.
             ExeFile2.BaseStream.Position = 17417890 'Position angeben an der das Byte liegt
-            Dim wert16 As Byte = CType(TextBoxAngleClose.Text, Byte)
-            ExeFile2.Write(wert16)
+            ExeFile2.Write(CType(TextBoxAngleClose.Text, Byte))
 
             ExeFile2.BaseStream.Position = 17417814 'Position angeben an der das Byte liegt
-            Dim wert17 As Byte = CType(TextBoxAngleMedium.Text, Byte)
-            ExeFile2.Write(wert17)
+            ExeFile2.Write(CType(TextBoxAngleMedium.Text, Byte))
 
             ExeFile2.BaseStream.Position = 17417738 'Position angeben an der das Byte liegt
-            Dim wert18 As Byte = CType(TextBoxAngleLong.Text, Byte)
-            ExeFile2.Write(wert18)
+            ExeFile2.Write(CType(TextBoxAngleLong.Text, Byte))
 
         End If
 
