@@ -649,8 +649,8 @@ Public Class DemoTweak
 
         ' The text must convert to a Short (-32768 to 32767) or CType throws, here before the
         ' file is opened, so nothing is written.
-        Dim wert10 As Short = CType(TextBoxResolution1.Text, Short)
-        Dim wert11 As Short = CType(TextBoxResolution2.Text, Short)
+        Dim width As Short = CType(TextBoxResolution1.Text, Short)
+        Dim height As Short = CType(TextBoxResolution2.Text, Short)
 
         ' FileMode.Open needs the file to exist. Writing at a fixed Position replaces bytes in
         ' place, and the file length stays the same while the offsets lie inside it.
@@ -660,27 +660,23 @@ Public Class DemoTweak
         ' height 4 bytes after width in each pair. Only the first pair (674240/674244) is read
         ' when the file is opened.
         ExeFile.BaseStream.Position = 674240 'Position angeben an der das Byte liegt
-        ExeFile.Write(wert10)
+        ExeFile.Write(width)
 
         ExeFile.BaseStream.Position = 674244 'Position angeben an der das Byte liegt
-        ExeFile.Write(wert11)
+        ExeFile.Write(height)
         '-------------------------------------------------------------------------------------------------
         ExeFile.BaseStream.Position = 674304 'Position angeben an der das Byte liegt
-        Dim wert12 As Short = CType(TextBoxResolution1.Text, Short)
-        ExeFile.Write(wert12)
+        ExeFile.Write(width)
 
         ExeFile.BaseStream.Position = 674308 'Position angeben an der das Byte liegt
-        Dim wert13 As Short = CType(TextBoxResolution2.Text, Short)
-        ExeFile.Write(wert13)
+        ExeFile.Write(height)
         '-------------------------------------------------------------------------------------------------
         'settings.exe
         ExeFile.BaseStream.Position = 674440 'Position angeben an der das Byte liegt
-        Dim wert14 As Short = CType(TextBoxResolution1.Text, Short)
-        ExeFile.Write(wert14)
+        ExeFile.Write(width)
 
         ExeFile.BaseStream.Position = 674444 'Position angeben an der das Byte liegt
-        Dim wert15 As Short = CType(TextBoxResolution2.Text, Short)
-        ExeFile.Write(wert15)
+        ExeFile.Write(height)
 
 
         ExeFile.Close()
