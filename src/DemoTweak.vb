@@ -584,62 +584,62 @@ Public Class DemoTweak
 
 
         'Kamera Liste
-        Dim ExeFile2 As New IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
+        Dim ExeFile As New IO.BinaryWriter(File.Open(TextBoxPfad.Text, FileMode.Open))
 
         ' Each camera block holds height at +0, near zoom at +8, far zoom at +13 and angle at +24.
         ' The blocks lie 76 bytes apart: Long starts at 17417714, Wide (Medium boxes) at 17417790
         ' = Long + 76, and Pitch Line (Close boxes) at 17417866 = Wide + 76. So Pitch Line's angle
         ' is at 17417866 + 24 = 17417890.
-        ExeFile2.BaseStream.Position = 17417714 'Position angeben an der das Byte liegt
+        ExeFile.BaseStream.Position = 17417714 'Position angeben an der das Byte liegt
         ' CType from String to Byte throws unless the text is a number within 0 to 255. The throw
         ' comes before that Write, so the offsets patched above it are already changed in the
         ' file.
-        ExeFile2.Write(CType(TextBoxNormalLongHeight.Text, Byte))
+        ExeFile.Write(CType(TextBoxNormalLongHeight.Text, Byte))
 
-        ExeFile2.BaseStream.Position = 17417722 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalLongNear.Text, Byte))
+        ExeFile.BaseStream.Position = 17417722 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalLongNear.Text, Byte))
 
-        ExeFile2.BaseStream.Position = 17417727 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalLongFar.Text, Byte))
-
-
-        ExeFile2.BaseStream.Position = 17417790 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalMediumHeight.Text, Byte))
-
-        ExeFile2.BaseStream.Position = 17417798 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalMediumNear.Text, Byte))
-
-        ExeFile2.BaseStream.Position = 17417803 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalMediumFar.Text, Byte))
+        ExeFile.BaseStream.Position = 17417727 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalLongFar.Text, Byte))
 
 
-        ExeFile2.BaseStream.Position = 17417866 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalCloseHeight.Text, Byte))
+        ExeFile.BaseStream.Position = 17417790 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalMediumHeight.Text, Byte))
 
-        ExeFile2.BaseStream.Position = 17417874 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalCloseNear.Text, Byte))
+        ExeFile.BaseStream.Position = 17417798 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalMediumNear.Text, Byte))
 
-        ExeFile2.BaseStream.Position = 17417879 'Position angeben an der das Byte liegt
-        ExeFile2.Write(CType(TextBoxNormalCloseFar.Text, Byte))
+        ExeFile.BaseStream.Position = 17417803 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalMediumFar.Text, Byte))
+
+
+        ExeFile.BaseStream.Position = 17417866 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalCloseHeight.Text, Byte))
+
+        ExeFile.BaseStream.Position = 17417874 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalCloseNear.Text, Byte))
+
+        ExeFile.BaseStream.Position = 17417879 'Position angeben an der das Byte liegt
+        ExeFile.Write(CType(TextBoxNormalCloseFar.Text, Byte))
         '-------------------------------------------------------------------------------------------------
         'Kamera Angle 
 
         If CheckBoxSetAngel.Checked Then
             ' Angles are written only when set Angle is ticked. Otherwise accepted angle edits
             ' stay in the angle boxes, and the file keeps its angle bytes.
-            ExeFile2.BaseStream.Position = 17417890 'Position angeben an der das Byte liegt
-            ExeFile2.Write(CType(TextBoxAngleClose.Text, Byte))
+            ExeFile.BaseStream.Position = 17417890 'Position angeben an der das Byte liegt
+            ExeFile.Write(CType(TextBoxAngleClose.Text, Byte))
 
-            ExeFile2.BaseStream.Position = 17417814 'Position angeben an der das Byte liegt
-            ExeFile2.Write(CType(TextBoxAngleMedium.Text, Byte))
+            ExeFile.BaseStream.Position = 17417814 'Position angeben an der das Byte liegt
+            ExeFile.Write(CType(TextBoxAngleMedium.Text, Byte))
 
-            ExeFile2.BaseStream.Position = 17417738 'Position angeben an der das Byte liegt
-            ExeFile2.Write(CType(TextBoxAngleLong.Text, Byte))
+            ExeFile.BaseStream.Position = 17417738 'Position angeben an der das Byte liegt
+            ExeFile.Write(CType(TextBoxAngleLong.Text, Byte))
 
         End If
 
 
-        ExeFile2.Close()
+        ExeFile.Close()
 
         MessageBox.Show("Settings saved...", "Done...", MessageBoxButtons.OK)
 
